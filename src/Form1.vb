@@ -21,15 +21,14 @@ Public Class Form1
     ''' </summary>
     Private Sub jszj_Click(sender As Object, e As EventArgs) Handles jszj.Click
         '总铜=总数量*单价
-        Dim zongTong As String = Val(sl.Text) * (dj.Text & dy.Text & dt.Text)
+        Dim zongTong As String = Val(sl.Text) * Val(dj.Text & dy.Text & dt.Text)
         '总价
         zj.Text = Int(zongTong / 10000)
-        ' Silver is the fractional part of the gold value times 100, truncated. For example, 12345
-        ' copper gives 1.2345 gold, so silver is 23.
-        zy.Text = Format((Int((zongTong / 10000 - Int(zongTong / 10000)) * 100)), "00")
-        ' Copper is the fractional part of the silver value times 100. For example, 12345 copper
-        ' gives 123.45, so copper is 45.
-        zt.Text = Format((Int((zongTong / 100 - Int(zongTong / 100)) * 100)), "00")
+        ' Silver is the whole hundreds of copper, modulo 100. For example, 12345 copper gives 123
+        ' hundreds, so silver is 23.
+        zy.Text = Format(Int(zongTong / 100) Mod 100, "00")
+        ' Copper is the copper count modulo 100. For example, 12345 copper gives 45.
+        zt.Text = Format(zongTong Mod 100, "00")
         '更改颜色
         Me.zj.ForeColor = Color.Red
         Me.zy.ForeColor = Color.Red
@@ -46,7 +45,7 @@ Public Class Form1
 
     Private Sub jssl_Click(sender As Object, e As EventArgs) Handles jssl.Click
         '数量=总铜/单价
-        sl.Text = Int((zj.Text & zy.Text & zt.Text) / (dj.Text & dy.Text & dt.Text))
+        sl.Text = Int(Val(zj.Text & zy.Text & zt.Text) / Val(dj.Text & dy.Text & dt.Text))
         zj.ForeColor = Color.Black
         zy.ForeColor = Color.Black
         zt.ForeColor = Color.Black
@@ -106,11 +105,11 @@ Public Class Form1
 
     Private Sub jsdj_Click(sender As Object, e As EventArgs) Handles jsdj.Click
         '计算单价
-        Dim zongTong As String = zj.Text & zy.Text & zt.Text
+        Dim zongTong As String = Val(zj.Text & zy.Text & zt.Text)
         '单价=总价/数量
-        dj.Text = Int(zongTong / sl.Text / 10000)
-        dy.Text = Format((Int((zongTong / sl.Text / 10000 - Int(zongTong / sl.Text / 10000)) * 100)), "00")
-        dt.Text = Format((Int((zongTong / sl.Text / 100 - Int(zongTong / sl.Text / 100)) * 100)), "00")
+        dj.Text = Int(zongTong / Val(sl.Text) / 10000)
+        dy.Text = Format(Int(zongTong / Val(sl.Text) / 100) Mod 100, "00")
+        dt.Text = Format(Int(zongTong / Val(sl.Text)) Mod 100, "00")
         zj.ForeColor = Color.Black
         zy.ForeColor = Color.Black
         zt.ForeColor = Color.Black

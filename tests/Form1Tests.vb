@@ -70,6 +70,12 @@ Public Class Form1Tests
         f.jszj.PerformClick()
         Assert.Equal({"1", "01", "01", "2", "2", "02", "02"}, Fields().Select(Function(t) t.Text))
         Assert.Equal({Color.Black, Color.Black, Color.Black, Color.Black, Color.Red, Color.Red, Color.Red}, Colors())
+        Enter("1", "15", "00", "1")
+        f.jszj.PerformClick()
+        Assert.Equal({"1", "15", "00"}, {f.zj.Text, f.zy.Text, f.zt.Text})
+        Enter("", "", "", "")
+        f.jszj.PerformClick()
+        Assert.Equal({"0", "00", "00"}, {f.zj.Text, f.zy.Text, f.zt.Text})
     End Sub
 
     <Fact>
@@ -79,6 +85,9 @@ Public Class Form1Tests
         f.jssl.PerformClick()
         Assert.Equal("9", f.sl.Text)
         Assert.Equal({Color.Black, Color.Black, Color.Black, Color.Red, Color.Black, Color.Black, Color.Black}, Colors())
+        Enter("1", "01", "01", "", "", "", "")
+        f.jssl.PerformClick()
+        Assert.Equal("0", f.sl.Text)
     End Sub
 
     <Fact>
@@ -88,6 +97,12 @@ Public Class Form1Tests
         f.jsdj.PerformClick()
         Assert.Equal({"0", "50", "50"}, {f.dj.Text, f.dy.Text, f.dt.Text})
         Assert.Equal({Color.Red, Color.Red, Color.Red, Color.Black, Color.Black, Color.Black, Color.Black}, Colors())
+        Enter("", "", "", "1", "1", "15", "00")
+        f.jsdj.PerformClick()
+        Assert.Equal({"1", "15", "00"}, {f.dj.Text, f.dy.Text, f.dt.Text})
+        ' Empty fields count as 0, as in the other calculations, and don't throw.
+        Enter("", "", "", "", "", "", "")
+        f.jsdj.PerformClick()
     End Sub
 
     <Fact>
