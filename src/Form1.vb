@@ -1,7 +1,7 @@
 Public Class Form1
-    Private Sub t_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dj.KeyPress, dt.KeyPress, dy.KeyPress, zj.KeyPress, zt.KeyPress, zy.KeyPress, sl.KeyPress
+    Private Sub 文本框_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dj.KeyPress, dt.KeyPress, dy.KeyPress, zj.KeyPress, zt.KeyPress, zy.KeyPress, sl.KeyPress
 
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Then
             '如果输入的是数字或退格时,不做任何处理
             e.Handled = False
         Else '否则就不处理,算无效输入
@@ -85,7 +85,7 @@ Public Class Form1
     ''' The joined copper count relies on two-digit silver and copper, so "5" becomes "05". An empty
     ''' field becomes "00".
     ''' </summary>
-    Private Sub zt_Resize(sender As Object, e As EventArgs) Handles zt.LostFocus, dt.LostFocus, dy.LostFocus, zy.LostFocus
+    Private Sub 银铜文本框_LostFocus(sender As Object, e As EventArgs) Handles zt.LostFocus, dt.LostFocus, dy.LostFocus, zy.LostFocus
         dy.Text = Format(Val(dy.Text), "00")
         dt.Text = Format(Val(dt.Text), "00")
         zy.Text = Format(Val(zy.Text), "00")

@@ -109,7 +109,7 @@ Public Class Form1Tests
     Public Sub FieldsTakeDigitsOnlyAndSilverAndCopperTwoDigits()
         Start()
         For Each field In Fields()
-            For Each key In {"7"c, ChrW(8), "a"c}
+            For Each key In {"7"c, ControlChars.Back, "a"c}
                 Dim e As New KeyPressEventArgs(key)
                 Raise(field, "OnKeyPress", e)
                 Assert.Equal(key = "a"c, e.Handled)
