@@ -41,20 +41,20 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Timer1 = New System.Timers.Timer()
+        Me.最小化 = New System.Windows.Forms.Button()
+        Me.最大化还原 = New System.Windows.Forms.Button()
+        Me.居中计时器 = New System.Timers.Timer()
         Me.中部 = New System.Windows.Forms.Panel()
         Me.shuoming = New System.Windows.Forms.Label()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.清零 = New System.Windows.Forms.Button()
         Me.控制按钮 = New System.Windows.Forms.Panel()
         Me.标题 = New System.Windows.Forms.Label()
-        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer3 = New System.Timers.Timer()
-        CType(Me.Timer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.淡入计时器 = New System.Windows.Forms.Timer(Me.components)
+        Me.淡出计时器 = New System.Timers.Timer()
+        CType(Me.居中计时器, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.中部.SuspendLayout()
         Me.控制按钮.SuspendLayout()
-        CType(Me.Timer3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.淡出计时器, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'dj
@@ -239,35 +239,35 @@ Partial Class Form1
         Me.Label6.TabIndex = 3
         Me.Label6.Text = "铜"
         '
-        'Button1
+        '最小化
         '
-        Me.Button1.Location = New System.Drawing.Point(3, 5)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(57, 28)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "最小化"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.最小化.Location = New System.Drawing.Point(3, 5)
+        Me.最小化.Name = "最小化"
+        Me.最小化.Size = New System.Drawing.Size(57, 28)
+        Me.最小化.TabIndex = 4
+        Me.最小化.Text = "最小化"
+        Me.最小化.UseVisualStyleBackColor = True
         '
-        'Button2
+        '最大化还原
         '
-        Me.Button2.Location = New System.Drawing.Point(66, 5)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(57, 28)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "最大化"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.最大化还原.Location = New System.Drawing.Point(66, 5)
+        Me.最大化还原.Name = "最大化还原"
+        Me.最大化还原.Size = New System.Drawing.Size(57, 28)
+        Me.最大化还原.TabIndex = 4
+        Me.最大化还原.Text = "最大化"
+        Me.最大化还原.UseVisualStyleBackColor = True
         '
-        'Timer1
+        '居中计时器
         '
-        Me.Timer1.Enabled = True
-        Me.Timer1.Interval = 1.0R
-        Me.Timer1.SynchronizingObject = Me
+        Me.居中计时器.Enabled = True
+        Me.居中计时器.Interval = 1.0R
+        Me.居中计时器.SynchronizingObject = Me
         '
         '中部
         '
         Me.中部.BackColor = System.Drawing.Color.Transparent
         Me.中部.Controls.Add(Me.shuoming)
-        Me.中部.Controls.Add(Me.Button3)
+        Me.中部.Controls.Add(Me.清零)
         Me.中部.Controls.Add(Me.Label6)
         Me.中部.Controls.Add(Me.Label5)
         Me.中部.Controls.Add(Me.Label4)
@@ -301,21 +301,21 @@ Partial Class Form1
         Me.shuoming.TabIndex = 7
         Me.shuoming.Text = "Label7"
         '
-        'Button3
+        '清零
         '
-        Me.Button3.Location = New System.Drawing.Point(601, 117)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(96, 65)
-        Me.Button3.TabIndex = 4
-        Me.Button3.Text = "清零"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.清零.Location = New System.Drawing.Point(601, 117)
+        Me.清零.Name = "清零"
+        Me.清零.Size = New System.Drawing.Size(96, 65)
+        Me.清零.TabIndex = 4
+        Me.清零.Text = "清零"
+        Me.清零.UseVisualStyleBackColor = True
         '
         '控制按钮
         '
         Me.控制按钮.BackColor = System.Drawing.Color.Transparent
-        Me.控制按钮.Controls.Add(Me.Button1)
+        Me.控制按钮.Controls.Add(Me.最小化)
         Me.控制按钮.Controls.Add(Me.tc)
-        Me.控制按钮.Controls.Add(Me.Button2)
+        Me.控制按钮.Controls.Add(Me.最大化还原)
         Me.控制按钮.Location = New System.Drawing.Point(730, -1)
         Me.控制按钮.Name = "控制按钮"
         Me.控制按钮.Size = New System.Drawing.Size(190, 36)
@@ -335,15 +335,15 @@ Partial Class Form1
         Me.标题.Text = "天下3交易助手1.0"
         Me.标题.Visible = False
         '
-        'Timer2
+        '淡入计时器
         '
-        Me.Timer2.Enabled = True
-        Me.Timer2.Interval = 10
+        Me.淡入计时器.Enabled = True
+        Me.淡入计时器.Interval = 10
         '
-        'Timer3
+        '淡出计时器
         '
-        Me.Timer3.Interval = 10.0R
-        Me.Timer3.SynchronizingObject = Me
+        Me.淡出计时器.Interval = 10.0R
+        Me.淡出计时器.SynchronizingObject = Me
         '
         'Form1
         '
@@ -362,11 +362,11 @@ Partial Class Form1
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "天下3-交易助手"
         Me.TransparencyKey = System.Drawing.Color.Transparent
-        CType(Me.Timer1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.居中计时器, System.ComponentModel.ISupportInitialize).EndInit()
         Me.中部.ResumeLayout(False)
         Me.中部.PerformLayout()
         Me.控制按钮.ResumeLayout(False)
-        CType(Me.Timer3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.淡出计时器, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -389,14 +389,14 @@ Partial Class Form1
     Friend WithEvents Label4 As Label
     Friend WithEvents Label5 As Label
     Friend WithEvents Label6 As Label
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
-    Friend WithEvents Timer1 As Timers.Timer
+    Friend WithEvents 最小化 As Button
+    Friend WithEvents 最大化还原 As Button
+    Friend WithEvents 居中计时器 As Timers.Timer
     Friend WithEvents 控制按钮 As Panel
     Friend WithEvents 中部 As Panel
     Friend WithEvents 标题 As Label
-    Friend WithEvents Button3 As Button
+    Friend WithEvents 清零 As Button
     Friend WithEvents shuoming As Label
-    Friend WithEvents Timer2 As Timer
-    Friend WithEvents Timer3 As Timers.Timer
+    Friend WithEvents 淡入计时器 As Timer
+    Friend WithEvents 淡出计时器 As Timers.Timer
 End Class

@@ -55,17 +55,17 @@ Public Class Form1
         dt.ForeColor = Color.Black
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If Button2.Text = "最大化" Then
+    Private Sub 最大化还原_Click(sender As Object, e As EventArgs) Handles 最大化还原.Click
+        If 最大化还原.Text = "最大化" Then
             Me.WindowState = FormWindowState.Maximized
-            Button2.Text = "还原"
+            最大化还原.Text = "还原"
         Else
             Me.WindowState = FormWindowState.Normal
-            Button2.Text = "最大化"
+            最大化还原.Text = "最大化"
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub 最小化_Click(sender As Object, e As EventArgs) Handles 最小化.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
@@ -73,7 +73,7 @@ Public Class Form1
     ''' Runs on the UI thread through SynchronizingObject and keeps the panels centred after
     ''' maximize or restore.
     ''' </summary>
-    Private Sub Timer1_Elapsed(sender As Object, e As Timers.ElapsedEventArgs) Handles Timer1.Elapsed
+    Private Sub 居中计时器_Elapsed(sender As Object, e As Timers.ElapsedEventArgs) Handles 居中计时器.Elapsed
         '设置主体位置
         中部.Top = Me.Height / 2 - 中部.Height / 2
         中部.Left = Me.Width / 2 - 中部.Width / 2
@@ -92,7 +92,7 @@ Public Class Form1
         zt.Text = Format(Val(zt.Text), "00")
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub 清零_Click(sender As Object, e As EventArgs) Handles 清零.Click
         dj.Text = ""
         dy.Text = ""
         dt.Text = ""
@@ -120,16 +120,16 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is cancelled so that Timer3 can fade the form out first.
+        ' Closing is cancelled so that 淡出计时器 can fade the form out first.
         e.Cancel = True
-        Timer3.Enabled = True
+        淡出计时器.Enabled = True
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         shuoming.Text = "注意：本程序有1铜的误差，初学vb.net也没人教都自学的。写的不好，请见谅！" & vbCrLf & "如有建议请联系游戏角色ID:示例玩家（示例服）或邮箱player@mail.example。"
     End Sub
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+    Private Sub 淡入计时器_Tick(sender As Object, e As EventArgs) Handles 淡入计时器.Tick
         If Me.Opacity < 1 Then
             Me.Opacity += 0.03
             If Me.Opacity = 1 Then
@@ -138,12 +138,12 @@ Public Class Form1
                 控制按钮.Visible = True
             End If
         Else
-            Timer2.Enabled = False
+            淡入计时器.Enabled = False
         End If
 
     End Sub
 
-    Private Sub Timer3_Elapsed(sender As Object, e As Timers.ElapsedEventArgs) Handles Timer3.Elapsed
+    Private Sub 淡出计时器_Elapsed(sender As Object, e As Timers.ElapsedEventArgs) Handles 淡出计时器.Elapsed
         ' Opacity stops at 0, so about 34 steps of 0.03 reach it. End then exits without raising
         ' FormClosing again.
         If Me.Opacity = 0 Then

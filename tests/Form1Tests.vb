@@ -47,8 +47,8 @@ Public Class Form1Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        f.Timer1.Stop()
-        f.Timer3.Stop()
+        f.居中计时器.Stop()
+        f.淡出计时器.Stop()
         f.Dispose()
     End Sub
 
@@ -59,7 +59,7 @@ Public Class Form1Tests
         f.Show()
         Assert.StartsWith("注意：本程序有1铜的误差", f.shuoming.Text)
         Assert.False(f.标题.Visible)
-        Pump(Function() Not f.Timer2.Enabled)
+        Pump(Function() Not f.淡入计时器.Enabled)
         Assert.Equal(1R, f.Opacity)
         Assert.True(f.标题.Visible AndAlso f.中部.Visible AndAlso f.控制按钮.Visible)
     End Sub
@@ -124,18 +124,18 @@ Public Class Form1Tests
     <Fact>
     Public Sub ClearEmptiesAllFields()
         Start()
-        f.Button3.PerformClick()
+        f.清零.PerformClick()
         Assert.All(Fields(), Sub(t) Assert.Equal("", t.Text))
     End Sub
 
     ' Unshown, so that WindowState is what the buttons set: Mono on 64 bits misreads a maximized
     ' window's state from the window manager.
     <Fact>
-    Public Sub WindowButtonsSetTheWindowStateAndTimer1KeepsThePanelsCentred()
+    Public Sub WindowButtonsSetTheWindowStateAndThePanelsStayCentred()
         f = New App().CreatedMainForm()
-        For Each click In {(f.Button2, FormWindowState.Maximized, "还原"), (f.Button2, FormWindowState.Normal, "最大化"), (f.Button1, FormWindowState.Minimized, "最大化")}
+        For Each click In {(f.最大化还原, FormWindowState.Maximized, "还原"), (f.最大化还原, FormWindowState.Normal, "最大化"), (f.最小化, FormWindowState.Minimized, "最大化")}
             Raise(click.Item1, "OnClick", EventArgs.Empty)
-            Assert.Equal((click.Item2, click.Item3), (f.WindowState, f.Button2.Text))
+            Assert.Equal((click.Item2, click.Item3), (f.WindowState, f.最大化还原.Text))
         Next
         f.Size = New Size(1200, 800)
         Pump(Function() f.控制按钮.Left = 1200 - f.控制按钮.Width)
@@ -149,12 +149,12 @@ Public Class Form1Tests
     Public Sub ExitAndCloseFadeOutInsteadOfClosing()
         Start()
         f.Close()
-        Assert.True(f.Timer3.Enabled AndAlso f.Visible)
-        f.Timer3.Stop()
+        Assert.True(f.淡出计时器.Enabled AndAlso f.Visible)
+        f.淡出计时器.Stop()
         f.tc.PerformClick()
-        Assert.True(f.Timer3.Enabled AndAlso f.Visible)
+        Assert.True(f.淡出计时器.Enabled AndAlso f.Visible)
         Pump(Function() f.Opacity < 0.9)
-        f.Timer3.Stop()
+        f.淡出计时器.Stop()
         Assert.InRange(f.Opacity, 0.01, 0.9)
     End Sub
 End Class
